@@ -1,0 +1,106 @@
+Public Class Drucktext
+    
+
+    Public Sub Drucktext_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ComboBox1.Visible = False
+        TextBox1.Visible = True
+        TextBox_EigenerText.Visible = False
+        cmd_EigenerText.Visible = False
+        lbl_Druckerauswahl.Visible = False
+        JetztDrucken.Visible = False
+        Drucken1.Visible = True
+        zurück1.Visible = True
+        cmd_EigenerText.Visible = False
+        TextBox_alles.Visible = False
+        Lbl_EigenerText.Visible = False
+        
+
+    End Sub
+    Private Sub Drucken1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Drucken1.Click
+
+        TextBox1.Visible = False
+        TextBox_EigenerText.Visible = True
+        cmd_EigenerText.Visible = True
+        Drucken1.Visible = False
+        zurück1.Visible = False
+        TextBox_alles.Visible = False
+        TextBox_EigenerText.Visible = True
+        cmd_EigenerText.Visible = True
+        Lbl_EigenerText.Visible = True
+
+
+        
+
+    End Sub
+
+    Private Sub cmd_EigenerText_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_EigenerText.Click
+
+        Dim PrintForm1 As New PrintForm()
+        Dim pd As New System.Drawing.Printing.PrintDocument
+        lbl_Druckerauswahl.Visible = True
+        ComboBox1.Text = ""
+        ComboBox1.Visible = True
+        JetztDrucken.Visible = True
+
+        ' The note comes first, then one blank line, then the prepared text.
+        TextBox_alles.Text = TextBox_EigenerText.Text + vbCrLf + vbCrLf + TextBox1.Text
+
+        For Each prt In System.Drawing.Printing.PrinterSettings.InstalledPrinters
+            ComboBox1.Items.Add(prt)
+        Next
+
+        ' A new PrintDocument names the system default printer, so that printer is preselected.
+        ComboBox1.Text = pd.PrinterSettings.PrinterName
+
+    
+    End Sub
+
+    Private Sub PrintDocument1_printpage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        TextBox_alles.Font = New System.Drawing.Font("Courier New", 8, FontStyle.Regular)
+
+        ' Draws with the form's font at 50,50 on a single page; HasMorePages stays False, so any
+        ' text past the page edge is not printed.
+        e.Graphics.DrawString(TextBox_alles.Text, Me.Font, Brushes.Black, 50, 50)
+        TextBox_alles.Font = New System.Drawing.Font("Courier New", 8, FontStyle.Regular)
+    End Sub
+
+
+    
+    Public Sub zurück1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zurück1.Click
+        Me.Hide()
+
+        Me.Close()
+
+
+    End Sub
+
+    Private Sub JetztDrucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JetztDrucken.Click
+
+        ComboBox1.Visible = False
+        TextBox1.Visible = False
+        TextBox_EigenerText.Visible = False
+        cmd_EigenerText.Visible = False
+        lbl_Druckerauswahl.Visible = False
+        JetztDrucken.Visible = False
+        Drucken1.Visible = True
+        zurück1.Visible = True
+        Lbl_EigenerText.Visible = False
+        TextBox_alles.Visible = True
+        ' The typed or chosen name is used as it is. An unknown printer name makes Print throw
+        ' InvalidPrinterException.
+        PrintDocument1.PrinterSettings.PrinterName = ComboBox1.Text
+        PrintDocument1.PrinterSettings.Copies = 1
+        PrintDocument1.Print()
+
+
+    End Sub
+
+    ''' <summary>
+    ''' This empty method is the one bound to the form's Load event. Drucktext_Load above has no
+    ''' Handles clause.
+    ''' </summary>
+    Private Sub Drucktext_Load_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class

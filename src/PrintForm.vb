@@ -1,0 +1,6 @@
+''' <summary>
+''' Declares no members, so it adds no state or behavior.
+''' </summary>
+Class PrintForm
+
+End Class
