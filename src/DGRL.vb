@@ -368,11 +368,11 @@ Public Class DGRL
     ''' <summary>
     ''' Changing a pipe fluid class invalidates any shown result.
     ''' </summary>
-    Private Sub mitMerkmal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rohrfluid1.CheckedChanged
+    Private Sub mitMerkmal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rohrfluid1.CheckedChanged, RohrFluid2.CheckedChanged
         x_Change()
         frame_Zusatz.Visible = False
     End Sub
-    Private Sub ohneMerkmal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rohrfluid3.CheckedChanged
+    Private Sub ohneMerkmal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rohrfluid3.CheckedChanged, Rohrfluid4.CheckedChanged
         x_Change()
         frame_Zusatz.Visible = False
     End Sub

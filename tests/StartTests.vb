@@ -1,9 +1,5 @@
 Public Class StartTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
-    End Sub
+    Inherits FormTest
 
     <Fact>
     Public Sub Start_shows_the_introduction_and_each_device_type_its_inputs()

@@ -12,6 +12,19 @@ Module Ui
     End Function
 
     ''' <summary>
+    ''' Checks the named radio buttons in order, as a user picks them, types PS and V or DN, and
+    ''' presses Los. Returns the messages that Los showed.
+    ''' </summary>
+    Function Calculate(ByVal f As DGRL, ByVal choices As String, ByVal ps As String, ByVal vdn As String) As List(Of String)
+        For Each name In choices.Split(" "c)
+            DirectCast(f.Controls.Find(name, True).Single(), RadioButton).Checked = True
+        Next
+        f.EinDruck.Text = ps
+        f.EinVDN.Text = vdn
+        Return Messages(AddressOf f.Los.PerformClick)
+    End Function
+
+    ''' <summary>
     ''' Runs action and answers every message box that it shows with the box's default button.
     ''' Returns the messages in the order they were shown.
     ''' </summary>
@@ -49,3 +62,15 @@ Module Ui
     End Sub
 
 End Module
+
+''' <summary>
+''' Base of the tests that open the program's windows: each closes what it left open.
+''' </summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+
+End Class
