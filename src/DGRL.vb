@@ -1570,6 +1570,8 @@ Public Class DGRL
     ''' </summary>
     Private Sub DiagrammZeigen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiagrammZeigen.Click
         Diagramme.Show()
+        ' The new window's first paint must come before the drawing, or it wipes the chart.
+        Application.DoEvents()
         Select Case IDiagramm
             Case 1
                 Diagramme.Diagramm1()

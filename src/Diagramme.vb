@@ -412,10 +412,11 @@ Public Class Diagramme
         ' for xmax = 10000 it is 10000.
         Do Until xmarkx > xmax
 
-            ' Str puts a leading space in front of a positive number, so index 1 is the first
-            ' digit. A 3 there or at the end marks a 3-step value such as 3000 or .3, which is
-            ' followed by a ten-step.
-            If Str(xIndex).Substring(Str(xIndex).Length - 1, 1) = 3 Or Str(xIndex).Substring(1, 1) = 3 Then
+            ' Str puts a leading space in front of a positive number. Index 1 is then the first
+            ' digit, or "." or "0" for values under 1, so the characters are compared as text. A
+            ' 3 there or at the end marks a 3-step value such as 3000 or .3, which is followed by
+            ' a ten-step.
+            If Str(xIndex).Substring(Str(xIndex).Length - 1, 1) = "3" Or Str(xIndex).Substring(1, 1) = "3" Then
                 xmarkx = xIndex * 10
                 xIndex = xIndex / 3 * 10
                 ' Rounding the logarithm snaps the value back to an exact power of ten, so Single
@@ -449,7 +450,7 @@ Public Class Diagramme
         ymarky = yIndex
         Do Until ymarky > ymax
 
-            If Str(yIndex).Substring(Str(yIndex).Length - 1, 1) = 3 Or Str(yIndex).Substring(1, 1) = 3 Then
+            If Str(yIndex).Substring(Str(yIndex).Length - 1, 1) = "3" Or Str(yIndex).Substring(1, 1) = "3" Then
                 ymarky = yIndex * 10
 
                 yIndex = yIndex / 3 * 10

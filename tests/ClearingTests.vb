@@ -6,7 +6,10 @@ Public Class ClearingTests
         Dim f = ShowMainForm()
         Calculate(f, "Druckbehälter gas Gruppe1 Gruppe1_BetrSichV", "10", "50")
         Assert.Equal("3", f.Kategorie.Text)
+        f.DiagrammZeigen.PerformClick()
+        Assert.NotNull(OpenForm(Of Diagramme)())
         f.EinDruck.Text = "100"
+        Assert.Null(OpenForm(Of Diagramme)())
         Assert.False(f.Frame_DGRL.Visible)
         Assert.False(f.Frame_BetrSichV.Visible)
         Assert.False(f.DiagrammZeigen.Visible)
