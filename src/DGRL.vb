@@ -1891,11 +1891,12 @@ Public Class DGRL
             Titel = Titel + vbCrLf
             Ausgabezeile3(Titel, "Stoffeigenschaften für die Bewertung nach der BetrSichV")
             If Rohrfluid1.Checked = True Then
-                Rohr_BetrSichV = Fluid_Rohrleitung(1) ' Fluid ist gefährlich, tritt Ex aus
+                Rohr_BetrSichV = Fluidtext(1) ' Fluid ist gefährlich, tritt Ex aus
             ElseIf RohrFluid2.Checked = True Then
                 Rohr_BetrSichV = Fluid_Rohrleitung(2) ' kein Gefahr für Explosion oder Austritt
             ElseIf Rohrfluid3.Checked = True Then
                 Rohr_BetrSichV = Fluid_Rohrleitung(3) '  Fluid sehr gefährlich, kein ZusatzKriterium angebracht
+                If flüssig.Checked = True Then Rohr_BetrSichV = Fluid_Rohrleitung(4) ' für Flüssigkeiten heißt Rohrfluid3 "keine"
             ElseIf Rohrfluid4.Checked = True Then
                 Rohr_BetrSichV = Fluid_Rohrleitung(4)
             End If

@@ -1,0 +1,53 @@
+Public Class PrintTests
+    Inherits FormTest
+
+    Private Shared Function PdfsSince(ByVal start As Date) As IEnumerable(Of IO.FileInfo)
+        Dim folder As New IO.DirectoryInfo(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"))
+        If Not folder.Exists Then Return {}
+        Return folder.GetFiles("*.pdf").Where(Function(p) p.LastWriteTimeUtc >= start AndAlso p.Length > 0)
+    End Function
+
+    Private Shared Function PdfText(ByVal pdf As IO.FileInfo) As String
+        Using pdftotext = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
+            Dim text = pdftotext.StandardOutput.ReadToEnd()
+            pdftotext.WaitForExit()
+            Return text
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The printer is the CUPS PDF printer that the README sets up as the default: each job
+    ''' becomes a PDF under $HOME/PDF.
+    ''' </summary>
+    <Fact>
+    Public Sub The_print_button_prints_the_own_note_and_the_printout_on_the_chosen_printer()
+        Dim f = ShowMainForm()
+        Calculate(f, "Rohrleitung gas Gruppe1 Rohrfluid1", "10", "400")
+        f.cmd_Drucken.PerformClick()
+        Dim page = OpenForm(Of Drucktext)()
+        Dim printout = page.TextBox1.Text
+        page.Drucken1.PerformClick()
+        Assert.True(page.TextBox_EigenerText.Visible)
+        Dim note = "Projekt Kühlwasser " & Guid.NewGuid().ToString("N")
+        page.TextBox_EigenerText.Text = note
+        DirectCast(page.Controls("cmd_EigenerText"), Button).PerformClick()
+        Assert.Equal(note & vbCrLf & vbCrLf & printout, page.TextBox_alles.Text)
+        Assert.Contains("PDF", page.ComboBox1.Items.Cast(Of String))
+        Assert.Equal(New Printing.PrinterSettings().PrinterName, page.ComboBox1.Text)
+
+        Dim start = Date.UtcNow.AddSeconds(-1)
+        page.JetztDrucken.PerformClick()
+        Dim deadline = Date.UtcNow.AddSeconds(60)
+        Dim pdf As IO.FileInfo = Nothing
+        Do Until pdf IsNot Nothing OrElse Date.UtcNow > deadline
+            Threading.Thread.Sleep(500)
+            pdf = PdfsSince(start).FirstOrDefault(Function(p) PdfText(p).Contains(note))
+        Loop
+        Assert.NotNull(pdf)
+        Dim text = PdfText(pdf)
+        For Each line In {"Druckgeräteart...........Rohrleitung", "Nenndurchmesser.......... 400 mm", "Kategorie DGRL........... 3", "Diagramm Anh. 3 DGRL..... 6", "Wiederkehrende Prüfung nach § 16 BetrSichV durch", "zugelassene Überwachungsstelle (ZÜS)"}
+            Assert.Contains(line, text)
+        Next
+    End Sub
+
+End Class
