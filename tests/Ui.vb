@@ -25,8 +25,9 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs action and answers every message box that it shows with the box's default button.
-    ''' Returns the messages in the order they were shown.
+    ''' Runs action and closes every message box that it shows, as the box's OK button does.
+    ''' Returns the messages in the order they were shown; Mono's message box keeps its text in the
+    ''' field msgbox_text.
     ''' </summary>
     Function Messages(ByVal action As Action) As List(Of String)
         Dim shown As New List(Of String)
