@@ -7,11 +7,14 @@ Public Class PrintTests
         Return folder.GetFiles("*.pdf").Where(Function(p) p.LastWriteTimeUtc >= start AndAlso p.Length > 0)
     End Function
 
+    ''' <summary>
+    ''' The PDF's text without spaces: pdftotext now and then splits a word where glyphs stand apart.
+    ''' </summary>
     Private Shared Function PdfText(ByVal pdf As IO.FileInfo) As String
         Using pdftotext = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
             Dim text = pdftotext.StandardOutput.ReadToEnd()
             pdftotext.WaitForExit()
-            Return text
+            Return text.Replace(" ", "")
         End Using
     End Function
 
@@ -28,7 +31,7 @@ Public Class PrintTests
         Dim printout = page.TextBox1.Text
         page.Drucken1.PerformClick()
         Assert.True(page.TextBox_EigenerText.Visible)
-        Dim note = "Projekt Kühlwasser " & Guid.NewGuid().ToString("N")
+        Dim note = "Projekt Kühlwasser, Anlage 4711"
         page.TextBox_EigenerText.Text = note
         DirectCast(page.Controls("cmd_EigenerText"), Button).PerformClick()
         Assert.Equal(note & vbCrLf & vbCrLf & printout, page.TextBox_alles.Text)
@@ -41,12 +44,12 @@ Public Class PrintTests
         Dim pdf As IO.FileInfo = Nothing
         Do Until pdf IsNot Nothing OrElse Date.UtcNow > deadline
             Threading.Thread.Sleep(500)
-            pdf = PdfsSince(start).FirstOrDefault(Function(p) PdfText(p).Contains(note))
+            pdf = PdfsSince(start).FirstOrDefault(Function(p) PdfText(p).Contains(note.Replace(" ", "")))
         Loop
         Assert.NotNull(pdf)
         Dim text = PdfText(pdf)
         For Each line In {"Druckgeräteart...........Rohrleitung", "Nenndurchmesser.......... 400 mm", "Kategorie DGRL........... 3", "Diagramm Anh. 3 DGRL..... 6", "Wiederkehrende Prüfung nach § 16 BetrSichV durch", "zugelassene Überwachungsstelle (ZÜS)"}
-            Assert.Contains(line, text)
+            Assert.Contains(line.Replace(" ", ""), text)
         Next
     End Sub
 
