@@ -41,13 +41,12 @@ Public Class PrintTests
         Dim start = Date.UtcNow.AddSeconds(-1)
         page.JetztDrucken.PerformClick()
         Dim deadline = Date.UtcNow.AddSeconds(60)
-        Dim pdf As IO.FileInfo = Nothing
-        Do Until pdf IsNot Nothing OrElse Date.UtcNow > deadline
+        Dim text As String = Nothing
+        Do Until text IsNot Nothing OrElse Date.UtcNow > deadline
             Threading.Thread.Sleep(500)
-            pdf = PdfsSince(start).FirstOrDefault(Function(p) PdfText(p).Contains(note.Replace(" ", "")))
+            text = PdfsSince(start).Select(AddressOf PdfText).FirstOrDefault(Function(t) t.Contains(note.Replace(" ", "")))
         Loop
-        Assert.NotNull(pdf)
-        Dim text = PdfText(pdf)
+        Assert.NotNull(text)
         For Each line In {"Druckgeräteart...........Rohrleitung", "Nenndurchmesser.......... 400 mm", "Kategorie DGRL........... 3", "Diagramm Anh. 3 DGRL..... 6", "Wiederkehrende Prüfung nach § 16 BetrSichV durch", "zugelassene Überwachungsstelle (ZÜS)"}
             Assert.Contains(line.Replace(" ", ""), text)
         Next
