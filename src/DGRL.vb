@@ -1037,11 +1037,9 @@ Public Class DGRL
                         End If
                         If Volumen <= 10 Then
                             If Druck > 1000 Then
-                                If Druck <= 32 Then
-                                    If Druck * Volumen > 1000 Then
-                                        If Druck * Volumen <= 10000 Then
-                                            PrüfInbetr = 2 : wiedPrüf = 1
-                                        End If
+                                If Druck * Volumen > 1000 Then
+                                    If Druck * Volumen <= 10000 Then
+                                        PrüfInbetr = 2 : wiedPrüf = 1
                                     End If
                                 End If
                             End If

@@ -66,4 +66,14 @@ Public Class ClassifyTests
         Assert.Equal(note, f.Hinweis.Text)
     End Sub
 
+    <Fact>
+    Public Sub A_liquid_group_2_vessel_over_1000_bar_with_PS_V_over_1000_needs_a_ZÜS_before_commissioning()
+        Dim f = ShowMainForm()
+        Assert.Empty(Calculate(f, "Druckbehälter flüssig Gruppe2 Gruppe2_BetrSichV", "2000", "2"))
+        Assert.Equal("1", f.Kategorie.Text)
+        Assert.Equal("zugelassene Überwachungsstelle (ZÜS)", f.Fenster_PrüfInbetr.Text)
+        Assert.Equal("befähigte Person (bP)", f.Fenster_wiedPrüf.Text)
+        Assert.Equal("<=10 J./ <= 10 J. / <= 10 (15) J.", f.Fenster_Fristen.Text)
+    End Sub
+
 End Class
