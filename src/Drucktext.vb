@@ -46,23 +46,29 @@ Public Class Drucktext
         ' The note comes first, then one blank line, then the prepared text.
         TextBox_alles.Text = TextBox_EigenerText.Text + vbCrLf + vbCrLf + TextBox1.Text
 
+        ComboBox1.Items.Clear()
         For Each prt In System.Drawing.Printing.PrinterSettings.InstalledPrinters
             ComboBox1.Items.Add(prt)
         Next
 
         ' A new PrintDocument names the system default printer, so that printer is preselected.
         ComboBox1.Text = pd.PrinterSettings.PrinterName
+        pd.Dispose()
 
     
     End Sub
 
     Private Sub PrintDocument1_printpage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim ersetzteSchrift As Font = TextBox_alles.Font
         TextBox_alles.Font = New System.Drawing.Font("Courier New", 8, FontStyle.Regular)
+        ersetzteSchrift.Dispose()
 
         ' Draws with the form's font at 50,50 on a single page; HasMorePages stays False, so any
         ' text past the page edge is not printed.
         e.Graphics.DrawString(TextBox_alles.Text, Me.Font, Brushes.Black, 50, 50)
+        ersetzteSchrift = TextBox_alles.Font
         TextBox_alles.Font = New System.Drawing.Font("Courier New", 8, FontStyle.Regular)
+        ersetzteSchrift.Dispose()
     End Sub
 
 
@@ -77,6 +83,12 @@ Public Class Drucktext
 
     Private Sub JetztDrucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JetztDrucken.Click
 
+        ' The list holds the installed printers. A name typed that is not among them is refused
+        ' here, before the printer settings or Print throw on it.
+        If Not ComboBox1.Items.Contains(ComboBox1.Text) Then
+            MsgBox("Der Drucker """ & ComboBox1.Text & """ ist nicht installiert.")
+            Exit Sub
+        End If
         ComboBox1.Visible = False
         TextBox1.Visible = False
         TextBox_EigenerText.Visible = False
@@ -87,8 +99,6 @@ Public Class Drucktext
         zurück1.Visible = True
         Lbl_EigenerText.Visible = False
         TextBox_alles.Visible = True
-        ' The typed or chosen name is used as it is. An unknown printer name makes Print throw
-        ' InvalidPrinterException.
         PrintDocument1.PrinterSettings.PrinterName = ComboBox1.Text
         PrintDocument1.PrinterSettings.Copies = 1
         PrintDocument1.Print()

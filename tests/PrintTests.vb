@@ -52,4 +52,15 @@ Public Class PrintTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub A_printer_name_that_is_not_installed_gives_a_message_instead_of_a_crash()
+        Dim page As New Drucktext()
+        page.Show()
+        page.Drucken1.PerformClick()
+        DirectCast(page.Controls("cmd_EigenerText"), Button).PerformClick()
+        page.ComboBox1.Text = "Kein Drucker"
+        Assert.Equal({"Der Drucker ""Kein Drucker"" ist nicht installiert."}, Messages(AddressOf page.JetztDrucken.PerformClick))
+        Assert.True(page.Visible)
+    End Sub
+
 End Class
