@@ -332,6 +332,10 @@ Public Class Diagramme
             DrawBuffer.FillEllipse(Fuellfarbe, xpic - 5, ypic - 5, 10, 10)
 
         End If
+        KoordPen.Dispose()
+        Fuellfarbe.Dispose()
+        DrawBuffer.Dispose()
+        drawGraph.Dispose()
 
 
     End Sub
@@ -471,7 +475,14 @@ Public Class Diagramme
         DrawBuffer.DrawString(TextY, Font, Brushes.Black, 2, yyDiagramm - (yymax + 20))
         DrawBuffer.DrawString(TextX, Font, Brushes.Black, xxmax - 100, yyDiagramm - (yy0 - 25))
 
-        DrawBuffer.DrawString(Titel, Font2, Brushes.Black, CInt(yyDiagramm / 2) - 150, yyDiagramm - (yy0 - 35))
+        DrawBuffer.DrawString(Titel, Font2, Brushes.Black, CInt(xxDiagramm / 2) - 150, yyDiagramm - (yy0 - 35))
+        Fuellfarbe.Dispose()
+        KoordPen1.Dispose()
+        KoordPen.Dispose()
+        Font2.Dispose()
+        Font.Dispose()
+        DrawBuffer.Dispose()
+        drawGraph.Dispose()
 
 
 
@@ -523,6 +534,9 @@ Public Class Diagramme
 
         skalay = ((yymax - yy0) / (lg(ymax) - lg(y0)))
 
+        ' The pens are made anew here; the earlier ones go unless KoordPen0 draws with them.
+        If KoordPen0 IsNot KoordPen Then KoordPen.Dispose()
+        If KoordPen0 IsNot KoordPen3 Then KoordPen3.Dispose()
         KoordPen = New Pen(Brushes.Black, 2)
         KoordPen3 = New Pen(Brushes.Black, 4)
 
@@ -534,6 +548,15 @@ Public Class Diagramme
         yy2 = yneu((lg(lymax) - lg(y0)) * skalay)
         'Malen
         DrawBuffer.DrawLine(KoordPen0, xx1, yy1, xx2, yy2)
+        KoordPen0.Dispose()
+        KoordPen.Dispose()
+        KoordPen1.Dispose()
+        KoordPen2.Dispose()
+        KoordPen3.Dispose()
+        Schrift.Dispose()
+        SchriftGross.Dispose()
+        DrawBuffer.Dispose()
+        drawGraph.Dispose()
 
 
     End Sub
@@ -554,6 +577,9 @@ Public Class Diagramme
         ypic = CInt(yneu(((lg(ys) - lg(y0)) * yskaliert)))
 
         DrawBuffer.DrawString(Text, Schrift, Brushes.Black, xpic, ypic)
+        Schrift.Dispose()
+        DrawBuffer.Dispose()
+        drawGraph.Dispose()
 
 
     End Sub
