@@ -313,7 +313,6 @@ Public Class Diagramme
 
     Sub Punktzeichnen(ByVal xs As Single, ByVal ys As Single)
 
-        Dim drawGraph As Graphics = Me.CreateGraphics
         Dim DrawBuffer As Graphics = Me.CreateGraphics
         Dim Fuellfarbe As New SolidBrush(Color.DarkRed)
         Dim xpic, ypic As Integer
@@ -335,7 +334,6 @@ Public Class Diagramme
         KoordPen.Dispose()
         Fuellfarbe.Dispose()
         DrawBuffer.Dispose()
-        drawGraph.Dispose()
 
 
     End Sub
@@ -373,16 +371,12 @@ Public Class Diagramme
     Sub Diagrammfeld(ByVal TextX As String, ByVal TextY As String, ByVal Titel As String)
 
 
-        Dim drawGraph As Graphics = Me.CreateGraphics
-
         Dim DrawBuffer As Graphics = Me.CreateGraphics
         Dim Font As New Font("Arial", 10)
         Dim Font2 As New Font("Arial", 14, FontStyle.Bold)
-        Dim xIndex, yIndex, xIndexalt, yIndexalt As Single
+        Dim xIndex, yIndex, xIndexalt As Single
         Dim xmarkx, ymarky As Single
         Dim KoordPen As Pen = New Pen(Brushes.Black, 2)
-        Dim KoordPen1 As Pen = New Pen(Brushes.Black, 4)
-        Dim Fuellfarbe As New SolidBrush(Color.LightGray)
 
         dyy = yymax - yy0
 
@@ -433,7 +427,7 @@ Public Class Diagramme
             ' The tick runs from the axis at y0 down to 0.9 times y0, just below the chart.
             LinieZeichnen(4, xIndex, y0, xIndex, 0.9 * y0)
             'Text an der x-Achse abtragen:
-            DrawBuffer.DrawString(Str(xIndex), Font, Brushes.Black, CSng(xinlgx(xIndex) - (3 * Str(xIndex).Length)), CSng(Str(yneu(-10))))
+            DrawBuffer.DrawString(Str(xIndex), Font, Brushes.Black, CSng(xinlgx(xIndex) - (3 * Str(xIndex).Length)), CSng(yneu(-10)))
         Loop
         'Ende x
         '-----------------------------------------------
@@ -476,13 +470,10 @@ Public Class Diagramme
         DrawBuffer.DrawString(TextX, Font, Brushes.Black, xxmax - 100, yyDiagramm - (yy0 - 25))
 
         DrawBuffer.DrawString(Titel, Font2, Brushes.Black, CInt(xxDiagramm / 2) - 150, yyDiagramm - (yy0 - 35))
-        Fuellfarbe.Dispose()
-        KoordPen1.Dispose()
         KoordPen.Dispose()
         Font2.Dispose()
         Font.Dispose()
         DrawBuffer.Dispose()
-        drawGraph.Dispose()
 
 
 
@@ -490,7 +481,6 @@ Public Class Diagramme
     Sub LinieZeichnen(ByVal penart As Integer, ByVal lx1 As Single, ByVal ly1 As Single, ByVal lxmax As Single, _
         ByVal lymax As Single)
 
-        Dim drawGraph As Graphics = Me.CreateGraphics
         Dim DrawBuffer As Graphics = Me.CreateGraphics
 
 
@@ -500,8 +490,6 @@ Public Class Diagramme
 
         Dim KoordPen3 As Pen
         Dim KoordPen0 As Pen
-        Dim Schrift = New Font("Arial", 12)
-        Dim SchriftGross = New Font("Arial", 16, FontStyle.Bold)
         Dim skalax, skalay As Single
         Dim xx1, xx2, yy1, yy2 As Integer
 
@@ -534,12 +522,6 @@ Public Class Diagramme
 
         skalay = ((yymax - yy0) / (lg(ymax) - lg(y0)))
 
-        ' The pens are made anew here; the earlier ones go unless KoordPen0 draws with them.
-        If KoordPen0 IsNot KoordPen Then KoordPen.Dispose()
-        If KoordPen0 IsNot KoordPen3 Then KoordPen3.Dispose()
-        KoordPen = New Pen(Brushes.Black, 2)
-        KoordPen3 = New Pen(Brushes.Black, 4)
-
         ' Assigning to Integer rounds to the nearest pixel.
         xx1 = ((lg(lx1) - lg(x0)) * skalax) + xx0 '   ' transformieren in Pixel
         xx2 = ((lg(lxmax) - lg(x0)) * skalax) + xx0 '   ' transformieren in Pixel
@@ -548,15 +530,11 @@ Public Class Diagramme
         yy2 = yneu((lg(lymax) - lg(y0)) * skalay)
         'Malen
         DrawBuffer.DrawLine(KoordPen0, xx1, yy1, xx2, yy2)
-        KoordPen0.Dispose()
         KoordPen.Dispose()
         KoordPen1.Dispose()
         KoordPen2.Dispose()
         KoordPen3.Dispose()
-        Schrift.Dispose()
-        SchriftGross.Dispose()
         DrawBuffer.Dispose()
-        drawGraph.Dispose()
 
 
     End Sub
@@ -564,12 +542,11 @@ Public Class Diagramme
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     End Sub
 
-    Private Sub TextEinfügen(ByVal Text As String, ByVal PenSize As Integer, ByVal xs As Single, ByVal ys As Single)
+    Private Sub TextEinfügen(ByVal Text As String, ByVal Schriftgröße As Integer, ByVal xs As Single, ByVal ys As Single)
 
         Dim xpic, ypic As Single
-        Dim drawGraph As Graphics = Me.CreateGraphics
         Dim DrawBuffer As Graphics = Me.CreateGraphics
-        Dim Schrift = New Font("Arial", PenSize, FontStyle.Bold)
+        Dim Schrift = New Font("Arial", Schriftgröße, FontStyle.Bold)
 
         ' DrawString places the top left corner of the text at the point, so labels hang below and
         ' to the right of the given value.
@@ -579,7 +556,6 @@ Public Class Diagramme
         DrawBuffer.DrawString(Text, Schrift, Brushes.Black, xpic, ypic)
         Schrift.Dispose()
         DrawBuffer.Dispose()
-        drawGraph.Dispose()
 
 
     End Sub
