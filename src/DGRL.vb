@@ -154,8 +154,8 @@ Public Class DGRL
                                & "Gefahrenhinweis H250," & vbCrLf _
                                & " – akut toxisch mit dem Gefahrenhinweis " _
                                & "H300, H310 oder H330."
-        ' Introduction text. It stays visible until y_change hides it on the first device type
-        ' selection.
+        ' Introduction text. It stays visible until Eingaben_zurücksetzen hides it on the first device
+        ' type selection.
         Beschreibung.Text = "Mit diesem Programm können Sie die Kategorien von Druckgeräten bestimmen und " _
                & "Prüfzuständigkeiten und Prüffristen ermitteln. " & vbCrLf _
                & " Die Druckgeräterichtlinie 2014/68/EU unterscheidet nach den Druckgerätearten und " _
@@ -186,7 +186,7 @@ Public Class DGRL
     ''' Full reset on a change of device type. It hides every frame, including the introduction, so
     ''' the caller can show exactly the frames its type needs.
     ''' </summary>
-    Private Sub y_change()
+    Private Sub Eingaben_zurücksetzen()
         Frame_Aggregatzustand.Visible = False
         Frame_BetrSichV.Visible = False
         Frame_DGRL.Visible = False
@@ -206,7 +206,7 @@ Public Class DGRL
     ''' Clears all results and notes. It is called from every input handler, so results only ever
     ''' belong to the current inputs.
     ''' </summary>
-    Private Sub x_Change()
+    Private Sub Ergebnisse_löschen()
         Besonderheittext = ""
         Besonderheit.Text = ""
         Kategorie.Text = ""
@@ -246,7 +246,7 @@ Public Class DGRL
     ''' for whichever device type is selected.
     ''' </summary>
     Private Sub gas_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gas.CheckedChanged
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
         If Druckbehälter.Checked = True Then
             Druckbehälter_Zustand()
@@ -300,7 +300,7 @@ Public Class DGRL
     ''' </summary>
     Private Sub flüssig_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flüssig.CheckedChanged
 
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
         If Druckbehälter.Checked = True Then
             Druckbehälter_Zustand()
@@ -349,31 +349,31 @@ Public Class DGRL
     ''' Changing a fluid group invalidates any shown result.
     ''' </summary>
     Private Sub Gruppe1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gruppe1.CheckedChanged
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
     End Sub
     Private Sub Gruppe2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gruppe2.CheckedChanged
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
     End Sub
     Private Sub Gruppe1_BetrSichV_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gruppe1_BetrSichV.CheckedChanged
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
 
     End Sub
     Private Sub Gruppe2_BetrSichV_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gruppe2_BetrSichV.CheckedChanged
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
     End Sub
     ''' <summary>
     ''' Changing a pipe fluid class invalidates any shown result.
     ''' </summary>
     Private Sub mitMerkmal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rohrfluid1.CheckedChanged, RohrFluid2.CheckedChanged
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
     End Sub
     Private Sub ohneMerkmal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rohrfluid3.CheckedChanged, Rohrfluid4.CheckedChanged
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
     End Sub
     ''' <summary>
@@ -381,12 +381,12 @@ Public Class DGRL
     ''' </summary>
     Private Sub EinDruck_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EinDruck.TextChanged
         ' falls Druck oder Nenndurchmesseränderte werden, müssen die Zusatzinformationen gelöscht werde
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
     End Sub
     Private Sub EinVDN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EinVDN.TextChanged
         ' falls Druck oder Nenndurchmesseränderte werden, müssen die Zusatzinformationen gelöscht werde
-        x_Change()
+        Ergebnisse_löschen()
         frame_Zusatz.Visible = False
     End Sub
 
@@ -407,8 +407,8 @@ Public Class DGRL
     ''' follow once gas or flüssig is picked.
     ''' </summary>
     Private Sub Druckbehälter_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Druckbehälter.CheckedChanged
-        y_change()
-        x_Change()
+        Eingaben_zurücksetzen()
+        Ergebnisse_löschen()
         Frame_Aggregatzustand.Visible = True
         Hilfe_Aggregatzustand.Visible = True
     End Sub
@@ -418,8 +418,8 @@ Public Class DGRL
     ''' without them, so data entry is offered straight away.
     ''' </summary>
     Private Sub überhitzungsgefährdet_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles überhitzungsgefährdet.CheckedChanged
-        y_change()
-        x_Change()
+        Eingaben_zurücksetzen()
+        Ergebnisse_löschen()
         Frame_Aggregatzustand.Visible = False
         Hilfe_Aggregatzustand.Visible = False
         Kategorie.Text = "" ' TextBox Diagramm auf Null
@@ -444,8 +444,8 @@ Public Class DGRL
     ''' Same first step as for vessels. The pipe inputs appear once the state is chosen.
     ''' </summary>
     Private Sub Rohrleitung_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rohrleitung.CheckedChanged
-        y_change()
-        x_Change()
+        Eingaben_zurücksetzen()
+        Ergebnisse_löschen()
         Frame_Aggregatzustand.Visible = True
         Hilfe_Aggregatzustand.Visible = True
     End Sub
@@ -456,7 +456,7 @@ Public Class DGRL
     ''' </summary>
     Private Sub Druckbehälter_Zustand()
         ' setzt die Anzeigen für die Eingaben bei Druckbehäter
-        x_Change()
+        Ergebnisse_löschen()
         Kategorie.Text = "" ' TextBox Diagramm auf Null
         Frame_Aggregatzustand.Visible = True
         Hilfe_Aggregatzustand.Visible = True
@@ -481,7 +481,7 @@ Public Class DGRL
     ''' state handlers.
     ''' </summary>
     Private Sub überhitzungsgefährdet_zustand()
-        x_Change()
+        Ergebnisse_löschen()
         Kategorie.Text = "" ' TextBox Diagramm auf Null
         Frame_Aggregatzustand.Visible = False
         Hilfe_Aggregatzustand.Visible = False
@@ -505,7 +505,7 @@ Public Class DGRL
     ''' group.
     ''' </summary>
     Private Sub Rohrleitung_Zustand()
-        x_Change()
+        Ergebnisse_löschen()
         Kategorie.Text = "" ' TextBox Diagramm auf Null
         Frame_Aggregatzustand.Visible = True
         Hilfe_Aggregatzustand.Visible = True
@@ -1786,7 +1786,7 @@ Public Class DGRL
     ''' included only when they hold text.
     ''' </summary>
     Private Sub cmd_Drucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Drucken.Click
-        Dim Schrott, Titel As String
+        Dim Wert, Titel As String
         Titel = "Ausgabe der Berechnung für die Einstufung eines Druckgerätes" & vbCrLf
         If Druckbehälter.Checked = True Then
             Ausgabezeile2(Titel, "Druckgeräteart", "Druckbehälter")
@@ -1795,34 +1795,34 @@ Public Class DGRL
             Ausgabezeile1(Titel, "zulässiger Druck PS", Str(Druck), 2, " bar")
             Ausgabezeile1(Titel, "Volumen", Str(Volumen), 2, "l.")
             If Gruppe1.Checked = True Then
-                Schrott = "1"
+                Wert = "1"
 
             Else
-                Schrott = "2"
+                Wert = "2"
             End If
-            Ausgabezeile2(Titel, "Fluidgruppe DGRL", Schrott)
+            Ausgabezeile2(Titel, "Fluidgruppe DGRL", Wert)
             If Gruppe1_BetrSichV.Checked = True Then
-                Schrott = "1"
+                Wert = "1"
 
             Else
-                Schrott = "2"
+                Wert = "2"
             End If
-            Ausgabezeile2(Titel, "Fluidgruppe nach BetrSichV", Schrott + "  (siehe Anlage 2, Abschnitt 4, Nr 2.3)")
+            Ausgabezeile2(Titel, "Fluidgruppe nach BetrSichV", Wert + "  (siehe Anlage 2, Abschnitt 4, Nr 2.3)")
             If gas.Checked = True Then
-                Schrott = "gasförmig / überhitzt"
+                Wert = "gasförmig / überhitzt"
             Else
-                Schrott = "flüssig"
+                Wert = "flüssig"
             End If
-            Ausgabezeile2(Titel, "Aggregatzustand", Schrott)
+            Ausgabezeile2(Titel, "Aggregatzustand", Wert)
             Titel = Titel + vbCrLf
             Ausgabezeile3(Titel, "Ergebnisse auf Grundlage der DGRL 2014/68EU")
             Ausgabezeile1(Titel, "Druckinhaltsprodukt", Str(PSVV), 2, " bar*l.")
             ' Categories 1 to 4 print as numbers. The two values without a category get their
             ' explanation text instead.
-            Schrott = Str(kat)
-            If kat = 0 Then Schrott = "Art. 4(3) gute Ingenieurpraxis"
-            If kat = -1 Then Schrott = "Nicht im Anwendungsbereich der DGRL"
-            Ausgabezeile2(Titel, "Kategorie DGRL", Schrott)
+            Wert = Str(kat)
+            If kat = 0 Then Wert = "Art. 4(3) gute Ingenieurpraxis"
+            If kat = -1 Then Wert = "Nicht im Anwendungsbereich der DGRL"
+            Ausgabezeile2(Titel, "Kategorie DGRL", Wert)
             Ausgabezeile2(Titel, "Diagramm Anh. 3 DGRL", Str(IDiagramm))
             If Not Besonderheit.Text = "" Then
                 Ausgabezeile2(Titel, "Besonderheit", Besonderheit.Text)
@@ -1854,10 +1854,10 @@ Public Class DGRL
             Titel = Titel + vbCrLf
             Ausgabezeile3(Titel, "Ergebnisse auf Grundlage der DGRL 2014/68EU")
             Ausgabezeile1(Titel, "Druckdurchinhaltsprodukt", Str(PSVV), 2, " bar*l.")
-            Schrott = Str(kat)
-            If kat = 0 Then Schrott = "Art. 4(3) gute Ingenieurpraxis"
-            If kat = -1 Then Schrott = "Nicht im Anwendungsbereich der DGRL"
-            Ausgabezeile2(Titel, "Kategorie DGRL", Schrott)
+            Wert = Str(kat)
+            If kat = 0 Then Wert = "Art. 4(3) gute Ingenieurpraxis"
+            If kat = -1 Then Wert = "Nicht im Anwendungsbereich der DGRL"
+            Ausgabezeile2(Titel, "Kategorie DGRL", Wert)
             Ausgabezeile2(Titel, "Diagramm Anh. 3 DGRL", Str(IDiagramm))
             If Not Besonderheit.Text = "" Then
                 Ausgabezeile2(Titel, "Besonderheit", Besonderheit.Text)
@@ -1881,11 +1881,11 @@ Public Class DGRL
             Ausgabezeile1(Titel, "zulässiger Druck PS", Str(Druck), 2, " bar")
             Ausgabezeile1(Titel, "Nenndurchmesser", Str(DN), 2, " mm")
             If Gruppe1.Checked = True Then
-                Schrott = "1"
+                Wert = "1"
             Else
-                Schrott = "2"
+                Wert = "2"
             End If
-            Ausgabezeile2(Titel, "Fluidgruppe DGRL", Schrott)
+            Ausgabezeile2(Titel, "Fluidgruppe DGRL", Wert)
             Titel = Titel + vbCrLf
             Ausgabezeile3(Titel, "Stoffeigenschaften für die Bewertung nach der BetrSichV")
             If Rohrfluid1.Checked = True Then
@@ -1903,18 +1903,18 @@ Public Class DGRL
             ' mitten im Wort stattfindet. Längenangabe in Kopfzeile angeben
             Ausgabezeile3(Titel, Rohr_BetrSichV)
             If gas.Checked = True Then
-                Schrott = "gasförmig/ überhitzt"
+                Wert = "gasförmig/ überhitzt"
             Else
-                Schrott = "flüssig"
+                Wert = "flüssig"
             End If
-            Ausgabezeile2(Titel, "Aggregatzustand", Schrott)
+            Ausgabezeile2(Titel, "Aggregatzustand", Wert)
             Titel = Titel + vbCrLf + "-------------------------------------------------------------------"
             Ausgabezeile3(Titel, ">>>> Ergebnisse auf Grundlage der DGRL 2014/68EU")
             Ausgabezeile1(Titel, "Druckdurchmesserprodukt", Str(PSVV), 2, " bar*mm")
-            Schrott = Str(kat)
-            If kat = 0 Then Schrott = "Art. 4(3) gute Ingenieurpraxis"
-            If kat = -1 Then Schrott = "Nicht im Anwendungsbereich der DGRL"
-            Ausgabezeile2(Titel, "Kategorie DGRL", Schrott)
+            Wert = Str(kat)
+            If kat = 0 Then Wert = "Art. 4(3) gute Ingenieurpraxis"
+            If kat = -1 Then Wert = "Nicht im Anwendungsbereich der DGRL"
+            Ausgabezeile2(Titel, "Kategorie DGRL", Wert)
             Ausgabezeile2(Titel, "Diagramm Anh. 3 DGRL", Str(IDiagramm))
             If Not Besonderheit.Text = "" Then
                 Ausgabezeile2(Titel, "Besonderheit", Besonderheit.Text)
