@@ -1484,9 +1484,6 @@ Public Class DGRL
             Label_PSV.Text = "PS * D"
         End If
         Diagramm.Text = IDiagramm
-        Dim s As Double
-        s = Str(PSVV)
-        Runden(s)
         Druckinhaltsprodukt.Text = PSVV
         Tabelle_Betriebssicherheitsverordnung.Text = Tabelle_BetrSichV
         Fenster_Fristen.Text = Text_Fristen
@@ -1745,33 +1742,23 @@ Public Class DGRL
         Dim Länge1 As Integer
         ' Länge bis zum Ende des Werts
         Dim Länge2 As Integer
-        ' Anzahl der Dezimalstellen
-        Dim Länge4 As Integer
         Länge1 = 25
         Länge2 = 10
-        Länge4 = 10
         '-----------------------------------------------
-        Dim Ausgabezeilexx As String
-        Ausgabezeilexx = ""
         string_formatieren_links(Groesse, Länge1)
         string_formatieren_links(Wert, Länge2)
 
-        Ausgabezeilexx = Groesse + Wert
-        Ausgabetext = Ausgabetext + vbCrLf + Ausgabezeilexx
+        Ausgabetext = Ausgabetext + vbCrLf + Groesse + Wert
 
     End Sub
     ' übertragen der Ausgabe in die Textbox Drucktext
     Sub Ausgabezeile2(ByRef Ausgabetext As String, ByVal Groesse As String, ByVal Wert As String)
         Dim Länge1 As Integer
-        Dim Länge5 As Integer
         ' Both columns are padded to 25 characters.
         Länge1 = 25
-        Länge5 = 20
-        Dim Ausgabezeilexx As String
         string_formatieren_links(Groesse, Länge1)
         string_formatieren_links(Wert, Länge1)
-        Ausgabezeilexx = Groesse + Wert
-        Ausgabetext = Ausgabetext + vbCrLf + Ausgabezeilexx
+        Ausgabetext = Ausgabetext + vbCrLf + Groesse + Wert
 
     End Sub
     ' übertragen der Ausgabetextes in die Textbox Drucktext
