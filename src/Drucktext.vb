@@ -36,7 +36,6 @@ Public Class Drucktext
 
     Private Sub cmd_EigenerText_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_EigenerText.Click
 
-        Dim PrintForm1 As New PrintForm()
         Dim pd As New System.Drawing.Printing.PrintDocument
         lbl_Druckerauswahl.Visible = True
         ComboBox1.Text = ""
